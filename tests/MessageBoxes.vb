@@ -22,3 +22,19 @@ Module MessageBoxes
         Return title
     End Function
 End Module
+
+''' <summary>
+''' A hidden control ignores PerformClick, so the tests show the window and open the tab pages
+''' that hold the controls, as a user does.
+''' </summary>
+Module Pages
+    Function OpenedAt(ByVal ParamArray pageNames() As String) As formMain
+        Dim main As New formMain()
+        main.Show()
+        For Each name As String In pageNames
+            Dim page As TabPage = CType(main.Controls.Find(name, True)(0), TabPage)
+            CType(page.Parent, TabControl).SelectedTab = page
+        Next
+        Return main
+    End Function
+End Module
