@@ -13,7 +13,7 @@ Module velocity
             Case 6 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.3048) 'feet per second
             Case 7 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 340.27) 'Furlong per fort night
             Case 8 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 299792458) 'Celeritas
-            Case 9 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 340.27) 'Mach number
+            Case 9 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 299702547) 'Light speed in air
         End Select
     End Sub
     ''' <summary>
@@ -33,7 +33,7 @@ Module velocity
             Case 6 : vystupCislo.Text = vstupCislo.Text * 3.2808398950131233595800524934383 * K 'feet per second
             Case 7 : vystupCislo.Text = vstupCislo.Text * 0.00293884268375113880153995356629 * K 'Furlong per fort night
             Case 8 : vystupCislo.Text = vstupCislo.Text * 3.3356409519815204957557671447492E-9 * K 'Celeritas
-            Case 9 : vystupCislo.Text = vstupCislo.Text * 0.00293884268375113880153995356629 * K 'Mach number
+            Case 9 : vystupCislo.Text = vstupCislo.Text * 3.3366416468926438586456190510786683E-9 * K 'Light speed in air
         End Select
     End Sub
 
