@@ -74,7 +74,7 @@ Public Class GeometryTests
     <Test>
     Public Sub CalculateWithNoShapeShowsTheError()
         Using main As formMain = OpenedAt("tabpRovinne", "tabpCtyruhelnik")
-            Assert.AreEqual(ctyrChybaNadpis, TitleOfMessageShownBy(Sub() main.btnCtyrCalculate.PerformClick()))
+            Assert.AreEqual(ctyrChybaText, MessageShownBy(Sub() main.btnCtyrCalculate.PerformClick()))
         End Using
     End Sub
 End Class

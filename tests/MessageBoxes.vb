@@ -1,14 +1,15 @@
 ''' <summary>
-''' Runs an action that shows a modal message box and returns the box's title after closing it.
+''' Runs an action that shows a modal message box and returns the box's message after closing it.
+''' Mono's message box keeps its message in the private field msgbox_text.
 ''' </summary>
 Module MessageBoxes
-    Function TitleOfMessageShownBy(ByVal action As Action) As String
-        Dim title As String = Nothing
+    Function MessageShownBy(ByVal action As Action) As String
+        Dim message As String = Nothing
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each form As Form In Application.OpenForms
                                        If form.GetType().Name.Contains("MessageBox") Then
-                                           title = form.Text
+                                           message = CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form))
                                            timer.Stop()
                                            form.Close()
                                            Exit For
@@ -19,7 +20,7 @@ Module MessageBoxes
         action()
         timer.Stop()
         timer.Dispose()
-        Return title
+        Return message
     End Function
 End Module
 

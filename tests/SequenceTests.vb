@@ -14,7 +14,7 @@ Public Class SequenceTests
             Assert.AreEqual("26", main.txtPoslAritmVycetSoucet.Text)
             Assert.AreEqual("1. 2|2. 5|3. 8|4. 11|", main.txtPoslAritmVycetUkazka.Text.Replace(vbNewLine, "|"))
             main.txtPoslAritmVycetIndexR.Text = "5"
-            Assert.AreEqual(poslAritmNadpis, TitleOfMessageShownBy(Sub() main.btnPoslAritmVycetCalculate.PerformClick()))
+            Assert.AreEqual(poslAritmText, MessageShownBy(Sub() main.btnPoslAritmVycetCalculate.PerformClick()))
         End Using
     End Sub
 
@@ -45,7 +45,7 @@ Public Class SequenceTests
             Assert.AreEqual(nekonDiver, main.lblPoslNekonTyp.Text)
             Assert.AreEqual(100, main.txtPoslNekonUkazka.Lines.Length - 1)
             main.txtPoslNekonA1.Text = "0"
-            Assert.AreEqual(poslAritmNadpis, TitleOfMessageShownBy(Sub() main.btnPoslNekonCalculate.PerformClick()))
+            Assert.AreEqual(poslNekonText, MessageShownBy(Sub() main.btnPoslNekonCalculate.PerformClick()))
         End Using
     End Sub
 
@@ -57,7 +57,7 @@ Public Class SequenceTests
             Assert.AreEqual("0, 1, 1, 2, 3", main.txtFibonacciPosloupnost.Text)
             For Each pocet As String In New String() {"0", "1478"}
                 main.txtFibonacciPocet.Text = pocet
-                Assert.AreEqual(poslFibonacciNadpis, TitleOfMessageShownBy(Sub() main.btnFibonacciCalculate.PerformClick()))
+                Assert.AreEqual(poslFibonacciText, MessageShownBy(Sub() main.btnFibonacciCalculate.PerformClick()))
             Next
         End Using
     End Sub
