@@ -1,16 +1,16 @@
 ''' <summary>
-''' Runs an action that shows a modal message box and returns the box's message after closing it.
-''' Mono's message box keeps its message in the private field msgbox_text.
+''' Runs an action that shows a modal dialog, reads the dialog with read, closes it and returns
+''' what was read. Mono's message box keeps its message in the private field msgbox_text.
 ''' </summary>
 Module MessageBoxes
-    Function MessageShownBy(ByVal action As Action) As String
-        Dim message As String = Nothing
+    Function ShownBy(ByVal action As Action, ByVal read As Func(Of Form, String)) As String
+        Dim result As String = Nothing
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each form As Form In Application.OpenForms
-                                       If form.GetType().Name.Contains("MessageBox") Then
-                                           message = CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form))
+                                       If form.Modal Then
                                            timer.Stop()
+                                           result = read(form)
                                            form.Close()
                                            Exit For
                                        End If
@@ -20,7 +20,11 @@ Module MessageBoxes
         action()
         timer.Stop()
         timer.Dispose()
-        Return message
+        Return result
+    End Function
+
+    Function MessageShownBy(ByVal action As Action) As String
+        Return ShownBy(action, Function(form) CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form)))
     End Function
 End Module
 
