@@ -1,7 +1,3 @@
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Threading
-
 <TestFixture>
 Public Class CzechTests
     Private english As New Dictionary(Of FieldInfo, Object)
@@ -9,16 +5,16 @@ Public Class CzechTests
 
     <SetUp>
     Public Sub SwitchToCzech()
-        culture = Thread.CurrentThread.CurrentUICulture
+        culture = Threading.Thread.CurrentThread.CurrentUICulture
         For Each field As FieldInfo In GetType(formMain).Assembly.GetType("Mathelper.NET.languageCore").GetFields()
             english(field) = field.GetValue(Nothing)
         Next
-        Thread.CurrentThread.CurrentUICulture = New CultureInfo("cs-CZ")
+        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo("cs-CZ")
     End Sub
 
     <TearDown>
     Public Sub SwitchBack()
-        Thread.CurrentThread.CurrentUICulture = culture
+        Threading.Thread.CurrentThread.CurrentUICulture = culture
         For Each pair As KeyValuePair(Of FieldInfo, Object) In english
             pair.Key.SetValue(Nothing, pair.Value)
         Next

@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 <TestFixture>
 Public Class MenuTests
     <Test>
