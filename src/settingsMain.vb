@@ -19,6 +19,10 @@ Public Class settingsMain
             ' restart.
             If MsgBox(langZmenaText, MsgBoxStyle.Information + MsgBoxStyle.YesNo, langZmenaNadpis) = MsgBoxResult.Yes Then
                 Application.Restart()
+                ' Under Mono the restart closes the forms but leaves the main message loop running,
+                ' and the registry is written only after a delay or at exit. Ending the old process
+                ' here writes the language before the new process reads it.
+                End
             End If
         End If
 
