@@ -66,59 +66,59 @@ Module languageCore '''' This module retrieves variables from the configuration 
 
     ''' <summary>
     ''' Overwrites each default above with the value from the culture file. GetSetting returns
-    ''' Nothing for a missing key, so such a key replaces the default with Nothing rather than
-    ''' keeping it. A file just created by settingsCore has no keys, so every string loaded here
-    ''' becomes Nothing. Each GetSetting call loads and parses the whole file again.
+    ''' Nothing for a missing key, and such a key keeps its English default, so a file just created
+    ''' by settingsCore, which has no keys, leaves every string in English. Each GetSetting call
+    ''' loads and parses the whole file again.
     ''' </summary>
     Sub langSUB()
         Dim xml As New Mathelper.NET.settingsCore(settingsCore.Config.PrivateFile)
 
-        pythOdvB = xml.GetSetting("pythOdvB")
-        pythOdvC = xml.GetSetting("pythOdvC")
-        pythPrep = xml.GetSetting("pythPrep")
+        pythOdvB = If(xml.GetSetting("pythOdvB"), pythOdvB)
+        pythOdvC = If(xml.GetSetting("pythOdvC"), pythOdvC)
+        pythPrep = If(xml.GetSetting("pythPrep"), pythPrep)
 
-        delitJePrvocislo = xml.GetSetting("delitJePrvocislo")
-        delitNeniPrvocislo = xml.GetSetting("delitNeniPrvocislo")
+        delitJePrvocislo = If(xml.GetSetting("delitJePrvocislo"), delitJePrvocislo)
+        delitNeniPrvocislo = If(xml.GetSetting("delitNeniPrvocislo"), delitNeniPrvocislo)
 
-        ctyrChybaText = xml.GetSetting("ctyrChybaText")
-        ctyrChybaNadpis = xml.GetSetting("ctyrChybaNadpis")
-        ctyrInfoCtverec = xml.GetSetting("ctyrInfoCtverec")
-        ctyrInfoObdelnik = xml.GetSetting("ctyrInfoObdelnik")
-        ctyrInfoKosoctverec = xml.GetSetting("ctyrInfoKosoctverec")
-        ctyrInfoLichobeznik = xml.GetSetting("ctyrInfoLichobeznik")
+        ctyrChybaText = If(xml.GetSetting("ctyrChybaText"), ctyrChybaText)
+        ctyrChybaNadpis = If(xml.GetSetting("ctyrChybaNadpis"), ctyrChybaNadpis)
+        ctyrInfoCtverec = If(xml.GetSetting("ctyrInfoCtverec"), ctyrInfoCtverec)
+        ctyrInfoObdelnik = If(xml.GetSetting("ctyrInfoObdelnik"), ctyrInfoObdelnik)
+        ctyrInfoKosoctverec = If(xml.GetSetting("ctyrInfoKosoctverec"), ctyrInfoKosoctverec)
+        ctyrInfoLichobeznik = If(xml.GetSetting("ctyrInfoLichobeznik"), ctyrInfoLichobeznik)
 
-        poslFibonacciText = xml.GetSetting("poslFibonacciText")
-        poslFibonacciNadpis = xml.GetSetting("poslFibonacciNadpis")
-        poslAritmText = xml.GetSetting("poslAritmText")
-        poslAritmNadpis = xml.GetSetting("poslAritmNadpis")
-        poslGeomText = xml.GetSetting("poslGeomText")
-        poslNekonText = xml.GetSetting("poslNekonText")
+        poslFibonacciText = If(xml.GetSetting("poslFibonacciText"), poslFibonacciText)
+        poslFibonacciNadpis = If(xml.GetSetting("poslFibonacciNadpis"), poslFibonacciNadpis)
+        poslAritmText = If(xml.GetSetting("poslAritmText"), poslAritmText)
+        poslAritmNadpis = If(xml.GetSetting("poslAritmNadpis"), poslAritmNadpis)
+        poslGeomText = If(xml.GetSetting("poslGeomText"), poslGeomText)
+        poslNekonText = If(xml.GetSetting("poslNekonText"), poslNekonText)
 
-        prevodyComboCisla = xml.GetSetting("prevodyComboCisla")
-        prevodyComboObjem = xml.GetSetting("prevodyComboObjem")
-        prevodyComboObsah = xml.GetSetting("prevodyComboObsah")
-        prevodyComboRychlost = xml.GetSetting("prevodyComboRychlost")
-        prevodyComboCas = xml.GetSetting("prevodyComboCas")
-        prevodyComboDelka = xml.GetSetting("prevodyComboDelka")
-        prevodyComboTeplota = xml.GetSetting("prevodyComboTeplota")
-        prevodyComboHmotnost = xml.GetSetting("prevodyComboHmotnost")
-        prevodyComboEnergie = xml.GetSetting("prevodyComboEnergie")
-        prevodyComboTlak = xml.GetSetting("prevodyComboTlak")
-        prevodyComboObjemDat = xml.GetSetting("prevodyComboObjemDat")
-        prevodyChybaText = xml.GetSetting("prevodyChybaText")
-        prevodyChybaText2 = xml.GetSetting("prevodyChybaText2")
+        prevodyComboCisla = If(xml.GetSetting("prevodyComboCisla"), prevodyComboCisla)
+        prevodyComboObjem = If(xml.GetSetting("prevodyComboObjem"), prevodyComboObjem)
+        prevodyComboObsah = If(xml.GetSetting("prevodyComboObsah"), prevodyComboObsah)
+        prevodyComboRychlost = If(xml.GetSetting("prevodyComboRychlost"), prevodyComboRychlost)
+        prevodyComboCas = If(xml.GetSetting("prevodyComboCas"), prevodyComboCas)
+        prevodyComboDelka = If(xml.GetSetting("prevodyComboDelka"), prevodyComboDelka)
+        prevodyComboTeplota = If(xml.GetSetting("prevodyComboTeplota"), prevodyComboTeplota)
+        prevodyComboHmotnost = If(xml.GetSetting("prevodyComboHmotnost"), prevodyComboHmotnost)
+        prevodyComboEnergie = If(xml.GetSetting("prevodyComboEnergie"), prevodyComboEnergie)
+        prevodyComboTlak = If(xml.GetSetting("prevodyComboTlak"), prevodyComboTlak)
+        prevodyComboObjemDat = If(xml.GetSetting("prevodyComboObjemDat"), prevodyComboObjemDat)
+        prevodyChybaText = If(xml.GetSetting("prevodyChybaText"), prevodyChybaText)
+        prevodyChybaText2 = If(xml.GetSetting("prevodyChybaText2"), prevodyChybaText2)
 
-        nedostupneText = xml.GetSetting("nedostupneText")
-        nedostupneNadpis = xml.GetSetting("nedostupneNadpis")
+        nedostupneText = If(xml.GetSetting("nedostupneText"), nedostupneText)
+        nedostupneNadpis = If(xml.GetSetting("nedostupneNadpis"), nedostupneNadpis)
 
-        nekonDiver = xml.GetSetting("nekonDiver")
-        nekonKonver = xml.GetSetting("nekonKonver")
+        nekonDiver = If(xml.GetSetting("nekonDiver"), nekonDiver)
+        nekonKonver = If(xml.GetSetting("nekonKonver"), nekonKonver)
 
-        aplikVerze = xml.GetSetting("aplikVerze")
-        langZmenaText = xml.GetSetting("langZmenaText")
-        langZmenaNadpis = xml.GetSetting("langZmenaNadpis")
+        aplikVerze = If(xml.GetSetting("aplikVerze"), aplikVerze)
+        langZmenaText = If(xml.GetSetting("langZmenaText"), langZmenaText)
+        langZmenaNadpis = If(xml.GetSetting("langZmenaNadpis"), langZmenaNadpis)
 
-        poslRadaNekon = xml.GetSetting("poslRadaNekon")
+        poslRadaNekon = If(xml.GetSetting("poslRadaNekon"), poslRadaNekon)
     End Sub
 
 End Module

@@ -33,14 +33,14 @@ Public Class settingsCore '''' This class contains code for retrieving and writi
         Dim sb As New StringBuilder
 
         sb.Append(My.Application.Info.DirectoryPath)
+        sb.Append("\")
+        sb.Append(System.Globalization.CultureInfo.CurrentUICulture.Name)
 
         If Not System.IO.Directory.Exists(sb.ToString) Then
             System.IO.Directory.CreateDirectory(sb.ToString)
         End If
 
         ' add a file name
-        sb.Append("\")
-        sb.Append(System.Globalization.CultureInfo.CurrentUICulture.Name)
         sb.Append("\")
         sb.Append(My.Application.Info.AssemblyName)
         sb.Append(".cfg")

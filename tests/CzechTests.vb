@@ -34,6 +34,16 @@ Public Class CzechTests
     End Sub
 
     <Test>
+    Public Sub CultureWithoutFolderKeepsEnglishStrings()
+        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo("de-DE")
+        langSUB()
+        IO.Directory.Delete(IO.Path.GetDirectoryName(settingsCore.filePath), True)
+        For Each pair As KeyValuePair(Of FieldInfo, Object) In english
+            Assert.AreEqual(pair.Value, pair.Key.GetValue(Nothing), pair.Key.Name)
+        Next
+    End Sub
+
+    <Test>
     Public Sub MainWindowShowsCzechTexts()
         Using main As New formMain()
             Assert.AreEqual("Dělitelnost", main.tabpDelit.Text)
