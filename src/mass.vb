@@ -10,11 +10,11 @@ Module mass
             Case 2 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 1 / 1000000) 'Miligram
             Case 3 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 100) 'Quintal
             Case 4 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 1000) 'Metric ton
-            Case 5 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.3732417216) 'Ounce
+            Case 5 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.3732417216) 'Troy pound
             Case 6 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.45359237) 'Pound
-            Case 7 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.0311034768) 'Troy pound
-            Case 8 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.000205196548333) 'Grain
-            Case 9 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.0002) 'Carat
+            Case 7 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.028349523125) 'Ounce
+            Case 8 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.000205196548333) 'Carat
+            Case 9 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.0002) 'Metric carat
             Case 10 : HMOTNOSTtoX(vystupTyp, vstupCislo, vystupCislo, 1.660538782E-27) 'Atomic mass unit
         End Select
     End Sub
@@ -30,11 +30,11 @@ Module mass
             Case 2 : vystupCislo.Text = vstupCislo.Text * 1000000 * K 'Miligram
             Case 3 : vystupCislo.Text = vstupCislo.Text * 0.01 * K ' Quintal
             Case 4 : vystupCislo.Text = vstupCislo.Text * 0.001 * K 'Metric Ton
-            Case 5 : vystupCislo.Text = vstupCislo.Text * 1 / 0.3732417216 * K 'Ounce
+            Case 5 : vystupCislo.Text = vstupCislo.Text * 1 / 0.3732417216 * K 'Troy pound
             Case 6 : vystupCislo.Text = vstupCislo.Text * 1 / 0.45359237 * K 'Pound
-            Case 7 : vystupCislo.Text = vstupCislo.Text * 1 / 0.0311034768 * K 'Troy pound
-            Case 8 : vystupCislo.Text = vstupCislo.Text * 1 / 0.000205196548333 * K 'Grain
-            Case 9 : vystupCislo.Text = vstupCislo.Text * 1 / 0.0002 * K 'Carat
+            Case 7 : vystupCislo.Text = vstupCislo.Text * 1 / 0.028349523125 * K 'Ounce
+            Case 8 : vystupCislo.Text = vstupCislo.Text * 1 / 0.000205196548333 * K 'Carat
+            Case 9 : vystupCislo.Text = vstupCislo.Text * 1 / 0.0002 * K 'Metric carat
             Case 10 : vystupCislo.Text = vstupCislo.Text * 1 / 1.660538782E-27 * K 'Atomic mass unit
         End Select
     End Sub

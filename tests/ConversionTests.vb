@@ -6,7 +6,7 @@ Public Class ConversionTests
         Dim cases(,) As Object = {
             {0, 0, 4, "1010", "A"}, {1, 1, 0, "1", 1000.0}, {2, 3, 1, "1", 10000.0}, {3, 9, 0, "1", 299702547.0},
             {4, 4, 3, "2", 120.0}, {5, 3, 2, "1", 1.609344}, {6, 1, 2, "100", 212.0}, {7, 2, 0, "180", System.Math.PI},
-            {8, 0, 1, "2", 2000.0}, {9, 6, 0, "1", 3600000.0}, {10, 3, 0, "1", 100000.0}, {11, 7, 0, "1", 8192.0}}
+            {8, 0, 1, "2", 2000.0}, {8, 7, 6, "16", 1.0}, {9, 6, 0, "1", 3600000.0}, {10, 3, 0, "1", 100000.0}, {11, 7, 0, "1", 8192.0}}
         Using main As formMain = OpenedAt("tabpPrevody")
             For i As Integer = 0 To cases.GetUpperBound(0)
                 main.listPrevody.SelectedIndex = CInt(cases(i, 0))
