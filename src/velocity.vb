@@ -11,7 +11,7 @@ Module velocity
             Case 4 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.44704) 'miles per hour
             Case 5 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.514444) 'knots
             Case 6 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 0.3048) 'feet per second
-            Case 7 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 340.27) 'Furlong per fort night
+            Case 7 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 340.27) 'Mach at sea level
             Case 8 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 299792458) 'Celeritas
             Case 9 : RYCHLOSTtoX(vystupTyp, vstupCislo, vystupCislo, 299702547) 'Light speed in air
         End Select
@@ -31,7 +31,7 @@ Module velocity
             ' Literals longer than about 17 significant digits are rounded to the nearest Double.
             Case 5 : vystupCislo.Text = vstupCislo.Text * 1.9438461717893492780555317974357 * K 'knots
             Case 6 : vystupCislo.Text = vstupCislo.Text * 3.2808398950131233595800524934383 * K 'feet per second
-            Case 7 : vystupCislo.Text = vstupCislo.Text * 0.00293884268375113880153995356629 * K 'Furlong per fort night
+            Case 7 : vystupCislo.Text = vstupCislo.Text * 0.00293884268375113880153995356629 * K 'Mach at sea level
             Case 8 : vystupCislo.Text = vstupCislo.Text * 3.3356409519815204957557671447492E-9 * K 'Celeritas
             Case 9 : vystupCislo.Text = vstupCislo.Text * 3.3366416468926438586456190510786683E-9 * K 'Light speed in air
         End Select
