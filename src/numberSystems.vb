@@ -44,8 +44,8 @@ Module numberSystems
     End Sub
     ''' <summary>
     ''' Remainders come out least significant first, which is why each digit is inserted at the
-    ''' front; 255 in base 16 gives 15 and 15, so "FF". Input "0" skips the loop and returns an
-    ''' empty string.
+    ''' front; 255 in base 16 gives 15 and 15, so "FF". The loop runs at least once, so input "0"
+    ''' gives "0".
     ''' </summary>
     Public Function DECtoX(ByVal cislo As String, ByVal zaklad As Short) As String
         Dim vysledek As New System.Text.StringBuilder() ' kám ukládá výsledek
@@ -59,12 +59,12 @@ Module numberSystems
             Throw New ArgumentException("Base must be in range 2-36")
         End If
 
-        While cislo
+        Do
             Dim cifra As Integer ' Zde je uložen zbytek po dělení
             cifra = cislo Mod zaklad
             cislo = cislo \ zaklad
             vysledek.Insert(0, "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ"(cifra))
-        End While
+        Loop While cislo
 
         Return vysledek.ToString()
     End Function
