@@ -28,7 +28,7 @@ Module sequence '''' This module contains sequence-related code
     ''' d = (As - Ar) / (S - R). Example: a2 = 5 and a5 = 14 give 9 / 3 = 3. Nothing is written when
     ''' S &lt;= R or R = 0, so the box keeps its previous text.
     ''' </summary>
-    Sub artimeticka_diference(ByVal R As Integer, ByVal S As Integer, ByVal Arr As Double, ByVal Ass As Double, ByRef diference As TextBox) '' function to calculate difference (arithmetic sequence)
+    Sub aritmeticka_diference(ByVal R As Integer, ByVal S As Integer, ByVal Arr As Double, ByVal Ass As Double, ByRef diference As TextBox) '' function to calculate difference (arithmetic sequence)
         If S > R And R <> 0 Then
             diference.Text = CStr((Ass - Arr) / (S - R))
         End If
