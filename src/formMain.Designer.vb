@@ -29,7 +29,7 @@ Partial Class formMain
         Me.tabRovinne = New System.Windows.Forms.TabControl
         Me.tabpPravyTrojuhelnik = New System.Windows.Forms.TabPage
         Me.grpTrojuhelnik = New System.Windows.Forms.GroupBox
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.grpGon = New System.Windows.Forms.GroupBox
         Me.lblGonInfo = New System.Windows.Forms.Label
         Me.txtGonCtrl = New System.Windows.Forms.TextBox
         Me.lblGonCtrl = New System.Windows.Forms.Label
@@ -176,8 +176,8 @@ Partial Class formMain
         Me.txtPoslGeomHodnotaS = New System.Windows.Forms.TextBox
         Me.txtPoslGeomIndexR = New System.Windows.Forms.TextBox
         Me.txtPoslGeomIndexS = New System.Windows.Forms.TextBox
-        Me.tapbNekonecnaGeom = New System.Windows.Forms.TabPage
-        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.tabpNekonecnaGeom = New System.Windows.Forms.TabPage
+        Me.grpPoslNekon = New System.Windows.Forms.GroupBox
         Me.lblPoslNekonTyp = New System.Windows.Forms.Label
         Me.lblPoslNekonTypInfo = New System.Windows.Forms.Label
         Me.lblPoslNekonInfo2 = New System.Windows.Forms.Label
@@ -239,7 +239,7 @@ Partial Class formMain
         Me.tabRovinne.SuspendLayout()
         Me.tabpPravyTrojuhelnik.SuspendLayout()
         Me.grpTrojuhelnik.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
+        Me.grpGon.SuspendLayout()
         CType(Me.picGon, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpPyth.SuspendLayout()
         Me.grpPythUnknown.SuspendLayout()
@@ -259,8 +259,8 @@ Partial Class formMain
         Me.grpPoslAritm.SuspendLayout()
         Me.tabpGeometricka.SuspendLayout()
         Me.grpPoslGeom.SuspendLayout()
-        Me.tapbNekonecnaGeom.SuspendLayout()
-        Me.GroupBox2.SuspendLayout()
+        Me.tabpNekonecnaGeom.SuspendLayout()
+        Me.grpPoslNekon.SuspendLayout()
         Me.tabpFibonacci.SuspendLayout()
         Me.grpPoslFibonacci.SuspendLayout()
         Me.tabpPrevody.SuspendLayout()
@@ -468,54 +468,54 @@ Partial Class formMain
         Me.grpTrojuhelnik.AccessibleName = Nothing
         resources.ApplyResources(Me.grpTrojuhelnik, "grpTrojuhelnik")
         Me.grpTrojuhelnik.BackgroundImage = Nothing
-        Me.grpTrojuhelnik.Controls.Add(Me.GroupBox1)
+        Me.grpTrojuhelnik.Controls.Add(Me.grpGon)
         Me.grpTrojuhelnik.Controls.Add(Me.grpPyth)
         Me.grpTrojuhelnik.Font = Nothing
         Me.grpTrojuhelnik.Name = "grpTrojuhelnik"
         Me.grpTrojuhelnik.TabStop = False
         '
-        'GroupBox1
+        'grpGon
         '
-        Me.GroupBox1.AccessibleDescription = Nothing
-        Me.GroupBox1.AccessibleName = Nothing
-        resources.ApplyResources(Me.GroupBox1, "GroupBox1")
-        Me.GroupBox1.BackgroundImage = Nothing
-        Me.GroupBox1.Controls.Add(Me.lblGonInfo)
-        Me.GroupBox1.Controls.Add(Me.txtGonCtrl)
-        Me.GroupBox1.Controls.Add(Me.lblGonCtrl)
-        Me.GroupBox1.Controls.Add(Me.txtGonAlfaSin)
-        Me.GroupBox1.Controls.Add(Me.txtGonAlfaTg)
-        Me.GroupBox1.Controls.Add(Me.txtGonBetaTg)
-        Me.GroupBox1.Controls.Add(Me.txtGonBetaSin)
-        Me.GroupBox1.Controls.Add(Me.txtGonGammaTg)
-        Me.GroupBox1.Controls.Add(Me.txtGonGammaCos)
-        Me.GroupBox1.Controls.Add(Me.txtGonBetaCos)
-        Me.GroupBox1.Controls.Add(Me.txtGonAlfaCos)
-        Me.GroupBox1.Controls.Add(Me.txtGonGammaSin)
-        Me.GroupBox1.Controls.Add(Me.lblGonAnglesDeg)
-        Me.GroupBox1.Controls.Add(Me.lblGonTg)
-        Me.GroupBox1.Controls.Add(Me.lblGonCos)
-        Me.GroupBox1.Controls.Add(Me.lblGonSin)
-        Me.GroupBox1.Controls.Add(Me.lblGonAnglesRad)
-        Me.GroupBox1.Controls.Add(Me.txtGonAnglesGammaRad)
-        Me.GroupBox1.Controls.Add(Me.txtGonAnglesBetaRad)
-        Me.GroupBox1.Controls.Add(Me.txtGonAnglesAlfaRad)
-        Me.GroupBox1.Controls.Add(Me.lblGonGamma)
-        Me.GroupBox1.Controls.Add(Me.lblGonBeta)
-        Me.GroupBox1.Controls.Add(Me.lblGonAlfa)
-        Me.GroupBox1.Controls.Add(Me.btnGonCopy)
-        Me.GroupBox1.Controls.Add(Me.lblGonSides)
-        Me.GroupBox1.Controls.Add(Me.txtGonAnglesGamma)
-        Me.GroupBox1.Controls.Add(Me.txtGonAnglesBeta)
-        Me.GroupBox1.Controls.Add(Me.txtGonAnglesAlfa)
-        Me.GroupBox1.Controls.Add(Me.txtGonGamma)
-        Me.GroupBox1.Controls.Add(Me.txtGonBeta)
-        Me.GroupBox1.Controls.Add(Me.txtGonAlfa)
-        Me.GroupBox1.Controls.Add(Me.btnGonCalculate)
-        Me.GroupBox1.Controls.Add(Me.picGon)
-        Me.GroupBox1.Font = Nothing
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.TabStop = False
+        Me.grpGon.AccessibleDescription = Nothing
+        Me.grpGon.AccessibleName = Nothing
+        resources.ApplyResources(Me.grpGon, "grpGon")
+        Me.grpGon.BackgroundImage = Nothing
+        Me.grpGon.Controls.Add(Me.lblGonInfo)
+        Me.grpGon.Controls.Add(Me.txtGonCtrl)
+        Me.grpGon.Controls.Add(Me.lblGonCtrl)
+        Me.grpGon.Controls.Add(Me.txtGonAlfaSin)
+        Me.grpGon.Controls.Add(Me.txtGonAlfaTg)
+        Me.grpGon.Controls.Add(Me.txtGonBetaTg)
+        Me.grpGon.Controls.Add(Me.txtGonBetaSin)
+        Me.grpGon.Controls.Add(Me.txtGonGammaTg)
+        Me.grpGon.Controls.Add(Me.txtGonGammaCos)
+        Me.grpGon.Controls.Add(Me.txtGonBetaCos)
+        Me.grpGon.Controls.Add(Me.txtGonAlfaCos)
+        Me.grpGon.Controls.Add(Me.txtGonGammaSin)
+        Me.grpGon.Controls.Add(Me.lblGonAnglesDeg)
+        Me.grpGon.Controls.Add(Me.lblGonTg)
+        Me.grpGon.Controls.Add(Me.lblGonCos)
+        Me.grpGon.Controls.Add(Me.lblGonSin)
+        Me.grpGon.Controls.Add(Me.lblGonAnglesRad)
+        Me.grpGon.Controls.Add(Me.txtGonAnglesGammaRad)
+        Me.grpGon.Controls.Add(Me.txtGonAnglesBetaRad)
+        Me.grpGon.Controls.Add(Me.txtGonAnglesAlfaRad)
+        Me.grpGon.Controls.Add(Me.lblGonGamma)
+        Me.grpGon.Controls.Add(Me.lblGonBeta)
+        Me.grpGon.Controls.Add(Me.lblGonAlfa)
+        Me.grpGon.Controls.Add(Me.btnGonCopy)
+        Me.grpGon.Controls.Add(Me.lblGonSides)
+        Me.grpGon.Controls.Add(Me.txtGonAnglesGamma)
+        Me.grpGon.Controls.Add(Me.txtGonAnglesBeta)
+        Me.grpGon.Controls.Add(Me.txtGonAnglesAlfa)
+        Me.grpGon.Controls.Add(Me.txtGonGamma)
+        Me.grpGon.Controls.Add(Me.txtGonBeta)
+        Me.grpGon.Controls.Add(Me.txtGonAlfa)
+        Me.grpGon.Controls.Add(Me.btnGonCalculate)
+        Me.grpGon.Controls.Add(Me.picGon)
+        Me.grpGon.Font = Nothing
+        Me.grpGon.Name = "grpGon"
+        Me.grpGon.TabStop = False
         '
         'lblGonInfo
         '
@@ -1479,7 +1479,7 @@ Partial Class formMain
         Me.tabPosloupnost.BackgroundImage = Nothing
         Me.tabPosloupnost.Controls.Add(Me.tabpAritmeticka)
         Me.tabPosloupnost.Controls.Add(Me.tabpGeometricka)
-        Me.tabPosloupnost.Controls.Add(Me.tapbNekonecnaGeom)
+        Me.tabPosloupnost.Controls.Add(Me.tabpNekonecnaGeom)
         Me.tabPosloupnost.Controls.Add(Me.tabpFibonacci)
         Me.tabPosloupnost.Font = Nothing
         Me.tabPosloupnost.Name = "tabPosloupnost"
@@ -1949,39 +1949,39 @@ Partial Class formMain
         Me.txtPoslGeomIndexS.Font = Nothing
         Me.txtPoslGeomIndexS.Name = "txtPoslGeomIndexS"
         '
-        'tapbNekonecnaGeom
+        'tabpNekonecnaGeom
         '
-        Me.tapbNekonecnaGeom.AccessibleDescription = Nothing
-        Me.tapbNekonecnaGeom.AccessibleName = Nothing
-        resources.ApplyResources(Me.tapbNekonecnaGeom, "tapbNekonecnaGeom")
-        Me.tapbNekonecnaGeom.BackgroundImage = Nothing
-        Me.tapbNekonecnaGeom.Controls.Add(Me.GroupBox2)
-        Me.tapbNekonecnaGeom.Font = Nothing
-        Me.tapbNekonecnaGeom.Name = "tapbNekonecnaGeom"
-        Me.tapbNekonecnaGeom.UseVisualStyleBackColor = True
+        Me.tabpNekonecnaGeom.AccessibleDescription = Nothing
+        Me.tabpNekonecnaGeom.AccessibleName = Nothing
+        resources.ApplyResources(Me.tabpNekonecnaGeom, "tabpNekonecnaGeom")
+        Me.tabpNekonecnaGeom.BackgroundImage = Nothing
+        Me.tabpNekonecnaGeom.Controls.Add(Me.grpPoslNekon)
+        Me.tabpNekonecnaGeom.Font = Nothing
+        Me.tabpNekonecnaGeom.Name = "tabpNekonecnaGeom"
+        Me.tabpNekonecnaGeom.UseVisualStyleBackColor = True
         '
-        'GroupBox2
+        'grpPoslNekon
         '
-        Me.GroupBox2.AccessibleDescription = Nothing
-        Me.GroupBox2.AccessibleName = Nothing
-        resources.ApplyResources(Me.GroupBox2, "GroupBox2")
-        Me.GroupBox2.BackgroundImage = Nothing
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonTyp)
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonTypInfo)
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonInfo2)
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonSoucet)
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonInfo1)
-        Me.GroupBox2.Controls.Add(Me.txtPoslNekonSoucet)
-        Me.GroupBox2.Controls.Add(Me.btnPoslNekonCalculate)
-        Me.GroupBox2.Controls.Add(Me.txtPoslNekonUkazka)
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonUkazka)
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonQ)
-        Me.GroupBox2.Controls.Add(Me.txtPoslNekonQ)
-        Me.GroupBox2.Controls.Add(Me.lblPoslNekonHodnota)
-        Me.GroupBox2.Controls.Add(Me.txtPoslNekonA1)
-        Me.GroupBox2.Font = Nothing
-        Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.TabStop = False
+        Me.grpPoslNekon.AccessibleDescription = Nothing
+        Me.grpPoslNekon.AccessibleName = Nothing
+        resources.ApplyResources(Me.grpPoslNekon, "grpPoslNekon")
+        Me.grpPoslNekon.BackgroundImage = Nothing
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonTyp)
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonTypInfo)
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonInfo2)
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonSoucet)
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonInfo1)
+        Me.grpPoslNekon.Controls.Add(Me.txtPoslNekonSoucet)
+        Me.grpPoslNekon.Controls.Add(Me.btnPoslNekonCalculate)
+        Me.grpPoslNekon.Controls.Add(Me.txtPoslNekonUkazka)
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonUkazka)
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonQ)
+        Me.grpPoslNekon.Controls.Add(Me.txtPoslNekonQ)
+        Me.grpPoslNekon.Controls.Add(Me.lblPoslNekonHodnota)
+        Me.grpPoslNekon.Controls.Add(Me.txtPoslNekonA1)
+        Me.grpPoslNekon.Font = Nothing
+        Me.grpPoslNekon.Name = "grpPoslNekon"
+        Me.grpPoslNekon.TabStop = False
         '
         'lblPoslNekonTyp
         '
@@ -2507,8 +2507,8 @@ Partial Class formMain
         Me.tabRovinne.ResumeLayout(False)
         Me.tabpPravyTrojuhelnik.ResumeLayout(False)
         Me.grpTrojuhelnik.ResumeLayout(False)
-        Me.GroupBox1.ResumeLayout(False)
-        Me.GroupBox1.PerformLayout()
+        Me.grpGon.ResumeLayout(False)
+        Me.grpGon.PerformLayout()
         CType(Me.picGon, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grpPyth.ResumeLayout(False)
         Me.grpPyth.PerformLayout()
@@ -2536,9 +2536,9 @@ Partial Class formMain
         Me.tabpGeometricka.ResumeLayout(False)
         Me.grpPoslGeom.ResumeLayout(False)
         Me.grpPoslGeom.PerformLayout()
-        Me.tapbNekonecnaGeom.ResumeLayout(False)
-        Me.GroupBox2.ResumeLayout(False)
-        Me.GroupBox2.PerformLayout()
+        Me.tabpNekonecnaGeom.ResumeLayout(False)
+        Me.grpPoslNekon.ResumeLayout(False)
+        Me.grpPoslNekon.PerformLayout()
         Me.tabpFibonacci.ResumeLayout(False)
         Me.grpPoslFibonacci.ResumeLayout(False)
         Me.grpPoslFibonacci.PerformLayout()

@@ -34,7 +34,7 @@ Public Class SequenceTests
 
     <Test>
     Public Sub InfiniteGeometricSeries()
-        Using main As formMain = OpenedAt("tabpPosloupnost", "tapbNekonecnaGeom")
+        Using main As formMain = OpenedAt("tabpPosloupnost", "tabpNekonecnaGeom")
             main.txtPoslNekonA1.Text = "4"
             main.txtPoslNekonQ.Text = "0.5"
             main.btnPoslNekonCalculate.PerformClick()
