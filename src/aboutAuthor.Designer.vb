@@ -24,11 +24,11 @@ Partial Class aboutAuthor
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(aboutAuthor))
         Me.btnClose = New System.Windows.Forms.Button
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.picAuthor = New System.Windows.Forms.PictureBox
         Me.lblName2 = New System.Windows.Forms.Label
         Me.lblNameInfo = New System.Windows.Forms.Label
         Me.lblWordName = New System.Windows.Forms.Label
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picAuthor, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'btnClose
@@ -38,11 +38,11 @@ Partial Class aboutAuthor
         Me.btnClose.Name = "btnClose"
         Me.btnClose.UseVisualStyleBackColor = True
         '
-        'PictureBox1
+        'picAuthor
         '
-        resources.ApplyResources(Me.PictureBox1, "PictureBox1")
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.TabStop = False
+        resources.ApplyResources(Me.picAuthor, "picAuthor")
+        Me.picAuthor.Name = "picAuthor"
+        Me.picAuthor.TabStop = False
         '
         'lblName2
         '
@@ -67,18 +67,18 @@ Partial Class aboutAuthor
         Me.Controls.Add(Me.lblWordName)
         Me.Controls.Add(Me.lblNameInfo)
         Me.Controls.Add(Me.lblName2)
-        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.picAuthor)
         Me.Controls.Add(Me.btnClose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "aboutAuthor"
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picAuthor, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents btnClose As System.Windows.Forms.Button
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picAuthor As System.Windows.Forms.PictureBox
     Friend WithEvents lblName2 As System.Windows.Forms.Label
     Friend WithEvents lblNameInfo As System.Windows.Forms.Label
     Friend WithEvents lblWordName As System.Windows.Forms.Label
