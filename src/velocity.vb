@@ -23,9 +23,8 @@ Module velocity
     Public Sub RYCHLOSTtoX(ByVal vystupTyp As System.Windows.Forms.ComboBox, ByVal vstupCislo As System.Windows.Forms.TextBox, ByRef vystupCislo As System.Windows.Forms.TextBox, ByVal K As Double)
         Select Case vystupTyp.SelectedIndex ' K = koeficient m ktery prevadi na SI
             Case 0 : vystupCislo.Text = vstupCislo.Text * K 'meter per second
-            ' The quoted factors are strings that * converts to Double at run time.
-            Case 1 : vystupCislo.Text = vstupCislo.Text * "360000" * K 'centimetre per hour
-            Case 2 : vystupCislo.Text = vstupCislo.Text * "3600" * K 'metres per hour
+            Case 1 : vystupCislo.Text = vstupCislo.Text * 360000 * K 'centimetre per hour
+            Case 2 : vystupCislo.Text = vstupCislo.Text * 3600 * K 'metres per hour
             Case 3 : vystupCislo.Text = vstupCislo.Text * 3.6 * K 'kilometres per hour
             Case 4 : vystupCislo.Text = vstupCislo.Text * 2.236936292054402 * K 'miles per hour
             ' Literals longer than about 17 significant digits are rounded to the nearest Double.
