@@ -89,7 +89,7 @@ Module numberSystems
                 Case "F"c : data = "15"
                 Case Else : data = znak
             End Select
-            mezivysledek = Val(mezivysledek) + Val(Val(data) * (zakladVstup ^ mocnitel))
+            mezivysledek = Val(mezivysledek) + Val(data) * (zakladVstup ^ mocnitel)
             mocnitel = mocnitel - 1
         Next
         XtoDEC = mezivysledek
