@@ -1,21 +1,21 @@
 Module data
     Sub prev_data(ByVal vstupCislo As TextBox, ByRef vystupCislo As TextBox, ByVal vstupTyp As ComboBox, ByVal vystupTyp As ComboBox)
         Select Case vstupTyp.SelectedIndex
-            Case 0 ' byte
+            Case 0 ' bit
                 DATAtoX(vystupTyp, vstupCislo, vystupCislo, 1.0)
-            Case 1 ' brontobyte
+            Case 1 ' J/K
                 DATAtoX(vystupTyp, vstupCislo, vystupCislo, 1.0449386307542158E+23)
-            Case 2 ' bit
+            Case 2 ' byte
                 DATAtoX(vystupTyp, vstupCislo, vystupCislo, 8.0)
-            Case 3 ' kb
+            Case 3 ' kB
                 DATAtoX(vystupTyp, vstupCislo, vystupCislo, 1000 * 8.0)
-            Case 4 ' Mb
+            Case 4 ' MB
                 DATAtoX(vystupTyp, vstupCislo, vystupCislo, 1000 * 1000 * 8.0)
-            Case 5 ' Gb
+            Case 5 ' GB
                 ' 1000 * 1000 * 1000 is still Integer arithmetic. 1e9 fits in Int32 before * 8.0
                 ' turns the product into a Double.
                 DATAtoX(vystupTyp, vstupCislo, vystupCislo, 1000 * 1000 * 1000 * 8.0)
-            Case 6 ' Tb
+            Case 6 ' TB
                 ' The leading 1000.0 makes the product a Double from the start. With an Integer
                 ' 1000, the fourth multiplication would exceed Int32 and fail.
                 DATAtoX(vystupTyp, vstupCislo, vystupCislo, 1000.0 * 1000 * 1000 * 1000 * 8.0)
@@ -37,19 +37,19 @@ Module data
     ''' </summary>
     Sub DATAtoX(ByVal vystupTyp As ComboBox, ByVal vstupCislo As TextBox, ByRef vystupCislo As TextBox, ByVal K As Double)
         Select Case vystupTyp.SelectedIndex
-            Case 0 ' byte
+            Case 0 ' bit
                 vystupCislo.Text = CDbl(vstupCislo.Text) * K
-            Case 1 ' brontobyte
+            Case 1 ' J/K
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / 1.0449386307542158E+23 * K
-            Case 2 ' bit
+            Case 2 ' byte
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / 8.0 * K
-            Case 3 ' kb
+            Case 3 ' kB
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / (1000 * 8.0) * K
-            Case 4 ' Mb
+            Case 4 ' MB
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / (1000 * 1000 * 8.0) * K
-            Case 5 ' Gb
+            Case 5 ' GB
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / (1000 * 1000 * 1000 * 8.0) * K
-            Case 6 ' Tb
+            Case 6 ' TB
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / (1000.0 * 1000 * 1000 * 1000 * 8.0) * K
             Case 7 ' KiB
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / (1024 * 8.0) * K

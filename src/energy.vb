@@ -11,13 +11,13 @@ Module energy
                 ENERGIEtoX(vystupTyp, vstupCislo, vystupCislo, 1054.5)
             Case 2 ' kalorie
                 ENERGIEtoX(vystupTyp, vstupCislo, vystupCislo, 4.185)
-            Case 3 ' tuny TNT
+            Case 3 ' Celsius heat unit
                 ENERGIEtoX(vystupTyp, vstupCislo, vystupCislo, 1899.100534716)
             Case 4 ' eV
                 ENERGIEtoX(vystupTyp, vstupCislo, vystupCislo, 0.000000000000000000160217733)
             Case 5 ' Hartree
                 ENERGIEtoX(vystupTyp, vstupCislo, vystupCislo, 0.000000000000000004359744)
-            Case 6 ' Wh
+            Case 6 ' kWh
                 ENERGIEtoX(vystupTyp, vstupCislo, vystupCislo, 3600.0 * 1000.0)
         End Select
     End Sub
@@ -29,7 +29,7 @@ Module energy
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / 1054.5 * K
             Case 2 ' kalorie
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / 4.185 * K
-            Case 3 ' tuny TNT
+            Case 3 ' Celsius heat unit
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / 1899.100534716 * K
             Case 4 ' eV
                 ' Evaluation runs left to right, so the value is first divided by the tiny factor.
@@ -37,7 +37,7 @@ Module energy
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / 0.000000000000000000160217733 * K
             Case 5 ' Hartree
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / 0.000000000000000004359744 * K
-            Case 6 ' Wh
+            Case 6 ' kWh
                 vystupCislo.Text = CDbl(vstupCislo.Text) * 1 / (3600.0 * 1000.0) * K
         End Select
     End Sub
